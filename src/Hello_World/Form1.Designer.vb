@@ -20,5 +20,28 @@ Partial Class Form1
     Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents picFrown As System.Windows.Forms.PictureBox
     Friend WithEvents picHappy As System.Windows.Forms.PictureBox
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'The faces' art is missing: each picture is a blank placeholder.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.picSmile = New System.Windows.Forms.PictureBox()
+        Me.picFrown = New System.Windows.Forms.PictureBox()
+        Me.picHappy = New System.Windows.Forms.PictureBox()
+        Me.lblMessage = New System.Windows.Forms.Label()
+        Me.btnExit = New System.Windows.Forms.Button()
+        Me.picSmile.SetBounds(24, 24, 64, 64)
+        Me.picFrown.SetBounds(112, 24, 64, 64)
+        Me.picHappy.SetBounds(200, 24, 64, 64)
+        Me.picSmile.BackColor = System.Drawing.Color.White
+        Me.picFrown.BackColor = System.Drawing.Color.White
+        Me.picHappy.BackColor = System.Drawing.Color.White
+        Me.lblMessage.SetBounds(24, 104, 240, 23)
+        Me.lblMessage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btnExit.SetBounds(106, 140, 75, 23)
+        Me.btnExit.Text = "Exit"
+        Me.ClientSize = New System.Drawing.Size(288, 184)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.picSmile, Me.picFrown, Me.picHappy, Me.lblMessage, Me.btnExit})
+        Me.Text = "Hello World"
+    End Sub
 End Class
 End Namespace
