@@ -1,0 +1,23 @@
+using Xunit;
+
+namespace Tests
+{
+    public class ConsoleTests
+    {
+        [Fact]
+        public void GreetingPrintsALineAfterEachKeyAndEndsAfterTheLast()
+        {
+            var terminal = new Terminal("Hello_World.exe");
+            string[] lines = { "The World has changed......", "I feel it in the water..", "I feel it in the Earth....", "I smell it in the air..." };
+            for (var i = 0; i < lines.Length; i++)
+            {
+                terminal.WaitFor(lines[i]);
+                Assert.False(terminal.Process.HasExited);
+                if (i + 1 < lines.Length) Assert.DoesNotContain(lines[i + 1], terminal.Output);
+                terminal.Type("k");
+            }
+            Assert.True(terminal.Process.WaitForExit(10000));
+            Assert.Equal(0, terminal.Process.ExitCode);
+        }
+    }
+}

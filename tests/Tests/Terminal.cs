@@ -1,0 +1,39 @@
+using System;
+using System.Diagnostics;
+using System.IO;
+using System.Text;
+using System.Threading;
+using Xunit;
+
+namespace Tests
+{
+    // Runs a built program of the test's folder in a pseudo-terminal and collects what it prints.
+    sealed class Terminal
+    {
+        public readonly Process Process;
+        private readonly StringBuilder output = new StringBuilder();
+
+        public Terminal(string program)
+        {
+            var exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program);
+            Process = Process.Start(new ProcessStartInfo("script", $"-qec \"mono '{exe}'\" /dev/null")
+            {
+                UseShellExecute = false, RedirectStandardInput = true, RedirectStandardOutput = true, StandardOutputEncoding = Encoding.UTF8
+            });
+            Process.OutputDataReceived += (sender, line) => { lock (output) output.AppendLine(line.Data); };
+            Process.BeginOutputReadLine();
+        }
+
+        public string Output { get { lock (output) return output.ToString(); } }
+
+        // Waits up to ten seconds for the text, then a little longer to let what would follow unasked come out.
+        public void WaitFor(string text)
+        {
+            for (var i = 0; i < 100 && !Output.Contains(text); i++) Thread.Sleep(100);
+            Assert.Contains(text, Output);
+            Thread.Sleep(300);
+        }
+
+        public void Type(string keys) => Process.StandardInput.Write(keys);
+    }
+}
