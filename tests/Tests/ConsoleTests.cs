@@ -19,5 +19,22 @@ namespace Tests
             Assert.True(terminal.Process.WaitForExit(10000));
             Assert.Equal(0, terminal.Process.ExitCode);
         }
+
+        [Fact]
+        public void ConversationRepliesWithTheNameTyped()
+        {
+            var terminal = new Terminal("Learning.exe");
+            foreach (var line in new[] { "Why am I on, it's not time yet?!", "Hi, I'm David...", "What should I call you, friend?" })
+            {
+                terminal.WaitFor(line);
+                terminal.Type("k");
+            }
+            terminal.Type("Ann\r");
+            terminal.WaitFor("Yeah… Ann You’re not from around here are you?");
+            Assert.Contains("I’ve always hated people named Ann but you... Seem... Different.", terminal.Output);
+            terminal.Type("k");
+            Assert.True(terminal.Process.WaitForExit(10000));
+            Assert.Equal(0, terminal.Process.ExitCode);
+        }
     }
 }
