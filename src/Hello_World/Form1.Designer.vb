@@ -21,7 +21,6 @@ Partial Class Form1
     Friend WithEvents picFrown As System.Windows.Forms.PictureBox
     Friend WithEvents picHappy As System.Windows.Forms.PictureBox
 
-    'NOTE: The following procedure is required by the Windows Form Designer
     'The faces' art is missing: each picture is a blank placeholder.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.picSmile = New System.Windows.Forms.PictureBox()

@@ -7,11 +7,9 @@ namespace Microsoft.SmallBasic.Library
 {
     public struct Primitive
     {
-        private readonly string text;
+        private string text;
 
-        private Primitive(string text) => this.text = text;
-
-        public static implicit operator Primitive(string text) => new Primitive(text);
+        public static implicit operator Primitive(string text) => new Primitive { text = text };
 
         public static Primitive operator +(Primitive left, Primitive right) => left.text + right.text;
 
@@ -20,8 +18,7 @@ namespace Microsoft.SmallBasic.Library
 
     public static class TextWindow
     {
-        // Whether the window has been written to or read from in this run.
-        private static bool visible;
+        private static bool visible; // written to or read from
 
         public static Primitive BackgroundColor { set => Console.BackgroundColor = Color(value); }
 

@@ -3,18 +3,14 @@ Imports System.Windows.Forms
 Imports Xunit
 
 Public Class Form1Tests
-    ' Raises the control's Click event as a mouse click does, so that the form's Handles wiring runs.
-    Private Shared Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub ClickedFaceAloneIsSunkenAndShowsItsLine()
         Using form As New Hello_World.Form1()
             Dim faces = {form.picSmile, form.picFrown, form.picHappy}
             Dim lines = {"Hello, world!", "Good-bye, cruel world!", "I`m going to DisneyWorld!"}
             For Each clicked In {0, 2, 1}
-                Click(faces(clicked))
+                ' OnClick raises Click as a mouse click does, so the form's Handles wiring runs.
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(faces(clicked), {EventArgs.Empty})
                 For i = 0 To 2
                     Assert.Equal(If(i = clicked, BorderStyle.Fixed3D, BorderStyle.None), faces(i).BorderStyle)
                 Next

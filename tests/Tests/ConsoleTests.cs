@@ -1,3 +1,4 @@
+using System;
 using Xunit;
 
 namespace Tests
@@ -8,16 +9,13 @@ namespace Tests
         public void GreetingPrintsALineAfterEachKeyAndEndsAfterTheLast()
         {
             var terminal = new Terminal("Hello_World.exe");
-            string[] lines = { "The World has changed......", "I feel it in the water..", "I feel it in the Earth....", "I smell it in the air..." };
-            for (var i = 0; i < lines.Length; i++)
+            foreach (var line in new[] { "The World has changed......", "I feel it in the water..", "I feel it in the Earth....", "I smell it in the air..." })
             {
-                terminal.WaitFor(lines[i]);
-                Assert.False(terminal.Process.HasExited);
-                if (i + 1 < lines.Length) Assert.DoesNotContain(lines[i + 1], terminal.Output);
+                terminal.WaitFor(line);
+                Assert.EndsWith(line + Environment.NewLine, terminal.Output);
                 terminal.Type("k");
             }
-            Assert.True(terminal.Process.WaitForExit(10000));
-            Assert.Equal(0, terminal.Process.ExitCode);
+            Assert.Equal(0, terminal.ExitCode());
         }
 
         [Fact]
@@ -33,8 +31,7 @@ namespace Tests
             terminal.WaitFor("Yeah… Ann You’re not from around here are you?");
             Assert.Contains("I’ve always hated people named Ann but you... Seem... Different.", terminal.Output);
             terminal.Type("k");
-            Assert.True(terminal.Process.WaitForExit(10000));
-            Assert.Equal(0, terminal.Process.ExitCode);
+            Assert.Equal(0, terminal.ExitCode());
         }
     }
 }

@@ -1,13 +1,11 @@
-using System;
 using System.Diagnostics;
-using System.IO;
 using System.Text;
 using System.Threading;
 using Xunit;
 
 namespace Tests
 {
-    // Runs a built program of the test's folder in a pseudo-terminal and collects what it prints.
+    // Runs a built program of the test's folder, its working folder, in a pseudo-terminal and collects what it prints.
     sealed class Terminal
     {
         public readonly Process Process;
@@ -15,8 +13,7 @@ namespace Tests
 
         public Terminal(string program)
         {
-            var exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program);
-            Process = Process.Start(new ProcessStartInfo("script", $"-qec \"mono '{exe}'\" /dev/null")
+            Process = Process.Start(new ProcessStartInfo("script", $"-qec \"mono '{program}'\" /dev/null")
             {
                 UseShellExecute = false, RedirectStandardInput = true, RedirectStandardOutput = true, StandardOutputEncoding = Encoding.UTF8
             });
@@ -26,7 +23,7 @@ namespace Tests
 
         public string Output { get { lock (output) return output.ToString(); } }
 
-        // Waits up to ten seconds for the text, then a little longer to let what would follow unasked come out.
+        // Waits up to ten seconds for the text, then lets what would follow it unasked come out.
         public void WaitFor(string text)
         {
             for (var i = 0; i < 100 && !Output.Contains(text); i++) Thread.Sleep(100);
@@ -35,5 +32,11 @@ namespace Tests
         }
 
         public void Type(string keys) => Process.StandardInput.Write(keys);
+
+        public int ExitCode()
+        {
+            Process.WaitForExit(10000);
+            return Process.ExitCode;
+        }
     }
 }
