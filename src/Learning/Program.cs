@@ -25,11 +25,9 @@ namespace Learning
             TextWindow.Pause();
             name = TextWindow.Read();
             Program.Delay(2000);
-            // The cast makes the whole expression use Primitive's operator + with the name read as
-            // a Primitive.
-            TextWindow.WriteLine((Primitive)"I’ve always hated people named " + name + " but you... Seem... Different.");
+            TextWindow.WriteLine("I’ve always hated people named " + name + " but you... Seem... Different.");
             Program.Delay(2000);
-            TextWindow.WriteLine((Primitive)"Yeah… " + name + " You’re not from around here are you?");
+            TextWindow.WriteLine("Yeah… " + name + " You’re not from around here are you?");
             TextWindow.PauseIfVisible();
             SmallBasicApplication.EndProgram();
         }
